@@ -1,0 +1,13 @@
+Option Strict On
+Option Explicit On
+
+
+Namespace My
+
+    Partial Friend Class MyApplication
+
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.compactaArquivos.Form1
+        End Sub
+    End Class
+End Namespace
