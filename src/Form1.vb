@@ -78,10 +78,12 @@ Public Class Form1
         Dim destino As FileInfo
         Dim lblmsgAux As New StringBuilder 'StringBuilder para concatenar mensagem
 
-        ' The sizes are read from disk after the call, even if it reported an error.
+        ' The sizes are read from disk after the call; when either file is missing, the error
+        ' has been shown and there is no size to show.
         compactaArquivo(txtCompactarOrigem.Text, txtCompactarDestino.Text)
         origem = New FileInfo(txtCompactarOrigem.Text)
         destino = New FileInfo(txtCompactarDestino.Text)
+        If Not origem.Exists OrElse Not destino.Exists Then Exit Sub
         Dim onum As Double = origem.Length
         lblmsgAux.Append("Arquivo Origem tamanho (original): ")
         lblmsgAux.AppendLine(onum)
@@ -102,6 +104,7 @@ Public Class Form1
         descompactaArquivo(txtDescompactarOrigem.Text, txtDescompactarDestino.Text)
         origem = New FileInfo(txtDescompactarOrigem.Text)
         destino = New FileInfo(txtDescompactarDestino.Text)
+        If Not origem.Exists OrElse Not destino.Exists Then Exit Sub
         lblmsgAux.Append("Arquivo Origem tamanho (original): ")
         lblmsgAux.AppendLine(origem.Length)
         lblmsgAux.Append("Arquivo Destino tamanho (Descompactado): ")

@@ -15,7 +15,14 @@ Public Class Form1Tests
             form.Show()
             form.Controls.Find(nomeOrigem, True)(0).Text = origem
             form.Controls.Find(nomeDestino, True)(0).Text = destino
-            DirectCast(form.Controls.Find(nomeBotao, True)(0), Button).PerformClick()
+            ' Closes the error message box, which would otherwise wait for a user.
+            Using fechaMensagem As New Timer With {.Interval = 200, .Enabled = True}
+                AddHandler fechaMensagem.Tick, Sub()
+                                                   Dim ultimo = Application.OpenForms(Application.OpenForms.Count - 1)
+                                                   If ultimo IsNot form Then ultimo.Close()
+                                               End Sub
+                DirectCast(form.Controls.Find(nomeBotao, True)(0), Button).PerformClick()
+            End Using
             Return form.Controls.Find("lblmsg", True)(0).Text
         End Using
     End Function
@@ -54,6 +61,20 @@ Public Class Form1Tests
         Assert.Equal(Conteudo(), File.ReadAllBytes(destino))
         Assert.Contains("(original): " & New FileInfo(origem).Length, msg)
         Assert.Contains("(Descompactado): " & New FileInfo(destino).Length, msg)
+    End Sub
+
+    <Fact>
+    Public Sub ArquivoInexistenteNaoDerrubaOPrograma()
+        Dim existente = Path.Combine(pasta, "existente")
+        File.WriteAllBytes(existente, Conteudo())
+        For Each botao In {"Compactar", "Descompactar"}
+            ' A missing source, then a destination in a missing folder.
+            For Each par In {({Path.Combine(pasta, "inexistente"), Path.Combine(pasta, "saida")}),
+                             ({existente, Path.Combine(pasta, "inexistente", "saida")})}
+                Dim msg = Clica("txt" & botao & "Origem", par(0), "txt" & botao & "Destino", par(1), "btn" & botao)
+                Assert.DoesNotContain("tamanho", msg)
+            Next
+        Next
     End Sub
 
 End Class
