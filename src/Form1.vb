@@ -15,7 +15,7 @@ Public Class Form1
     ''' Errors are shown in a message box, not raised.
     ''' </summary>
     Sub compactaArquivo(ByVal arquivoOrigem As String, ByVal arquivoDestino As String)
-        Dim Origem As Integer
+        Dim bytesLidos As Integer
         Try
             streamFonte = New FileStream(arquivoOrigem, FileMode.Open, FileAccess.Read)
             streamDestino = New FileStream(arquivoDestino, FileMode.Create, FileAccess.Write)
@@ -26,11 +26,11 @@ Public Class Form1
             ' at most 4096.
             Dim bytes(4096) As Byte
             Do
-                Origem = streamFonte.Read(bytes, 0, 4096)
+                bytesLidos = streamFonte.Read(bytes, 0, 4096)
                 ' Read returns 0 only at end of stream. Shorter reads are written using the count
                 ' they return.
-                If Origem = 0 Then Exit Do
-                streamCompactado.Write(bytes, 0, Origem)
+                If bytesLidos = 0 Then Exit Do
+                streamCompactado.Write(bytes, 0, bytesLidos)
             Loop
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -48,7 +48,7 @@ Public Class Form1
     ''' are shown in a message box.
     ''' </summary>
     Sub descompactaArquivo(ByVal arquivoOrigem As String, ByVal arquivoDestino As String)
-        Dim Origem As Integer
+        Dim bytesLidos As Integer
         Try
             streamFonte = New FileStream(arquivoOrigem, FileMode.Open, FileAccess.Read)
             streamDestino = New FileStream(arquivoDestino, FileMode.Create, FileAccess.Write)
@@ -56,9 +56,9 @@ Public Class Form1
             streamDescompactado = New GZipStream(streamFonte, CompressionMode.Decompress, True)
             Dim bytes(4096) As Byte
             Do
-                Origem = streamDescompactado.Read(bytes, 0, 4096)
-                If Origem = 0 Then Exit Do
-                streamDestino.Write(bytes, 0, Origem)
+                bytesLidos = streamDescompactado.Read(bytes, 0, 4096)
+                If bytesLidos = 0 Then Exit Do
+                streamDestino.Write(bytes, 0, bytesLidos)
             Loop
 
         Catch ex As Exception
