@@ -84,9 +84,8 @@ Public Class Form1
         origem = New FileInfo(txtCompactarOrigem.Text)
         destino = New FileInfo(txtCompactarDestino.Text)
         If Not origem.Exists OrElse Not destino.Exists Then Exit Sub
-        Dim onum As Double = origem.Length
         lblmsgAux.Append("Arquivo Origem tamanho (original): ")
-        lblmsgAux.AppendLine(onum)
+        lblmsgAux.AppendLine(origem.Length)
         lblmsgAux.Append("Arquivo Destino tamanho (compactado): ")
         lblmsgAux.AppendLine(destino.Length)
         lblmsg.Text = lblmsgAux.ToString
